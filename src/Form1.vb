@@ -6,7 +6,7 @@ Public Class Form1
 
     Private Sub PlayBackgroundSoundFile()
 
-        My.Computer.Audio.Play("F:\Intro To VB\VB Projects/slot54.wav",
+        My.Computer.Audio.Play(My.Application.Info.DirectoryPath & "/slot54.wav",
            AudioPlayMode.WaitToComplete)
     End Sub
 
