@@ -29,10 +29,7 @@ Public Class Form1
         If (Slot1.Text = 7) And (Slot2.Text = 7) Or (Slot1.Text = 7) And (Slot3.Text = 7) Or (Slot2.Text = 7) And (Slot3.Text = 7) Then
             MsgBox("Feelin' lucky? +1")
             CoinNum.Text = CoinNum.Text + 1
-        End If
-
-
-        If (Slot1.Text = 7) Or (Slot2.Text = 7) Or (Slot3.Text = 7) Then
+        ElseIf (Slot1.Text = 7) Or (Slot2.Text = 7) Or (Slot3.Text = 7) Then
             MsgBox("So close...")
 
         End If

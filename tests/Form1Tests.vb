@@ -63,7 +63,7 @@ Public Class Form1Tests
             Seed(3, 2)
             Click(form, "PullBttn")
             Assert.Equal("9", form.Controls("CoinNum").Text)
-            Assert.Equal({"Feelin' lucky? +1", "So close..."}, Messages)
+            Assert.Equal({"Feelin' lucky? +1"}, Messages)
             Messages.Clear()
             Seed(3, 1)
             Click(form, "PullBttn")
@@ -95,7 +95,7 @@ Public Class Form1Tests
             form.Show()
             Seed(3, 3)
             Click(form, "PullBttn")
-            Assert.Equal({"You Win! +3", "Feelin' lucky? +1", "So close..."}, Messages)
+            Assert.Equal({"You Win! +3", "Feelin' lucky? +1"}, Messages)
             Assert.Equal("13", form.Controls("CoinNum").Text)
         End Using
     End Sub
